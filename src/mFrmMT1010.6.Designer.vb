@@ -1,0 +1,83 @@
+Partial Class mFrmMT1010
+    Inherits System.Windows.Forms.Form
+#Region "Windows フォーム デザイナで生成されたコード"
+
+    Friend WithEvents lblTenpo14 As System.Windows.Forms.Label
+    Friend WithEvents Chk36 As System.Windows.Forms.CheckBox
+    Friend WithEvents lblTenpoNM36 As System.Windows.Forms.Label
+    Friend WithEvents lblTenpo36 As System.Windows.Forms.Label
+    Friend WithEvents Chk13 As System.Windows.Forms.CheckBox
+    Friend WithEvents lblTenpoNM13 As System.Windows.Forms.Label
+    Friend WithEvents lblTenpo13 As System.Windows.Forms.Label
+    Friend WithEvents Chk35 As System.Windows.Forms.CheckBox
+    Friend WithEvents lblTenpoNM35 As System.Windows.Forms.Label
+    Friend WithEvents lblTenpo35 As System.Windows.Forms.Label
+    Friend WithEvents Chk12 As System.Windows.Forms.CheckBox
+    Friend WithEvents lblTenpoNM12 As System.Windows.Forms.Label
+    Friend WithEvents lblTenpo12 As System.Windows.Forms.Label
+    Friend WithEvents Chk34 As System.Windows.Forms.CheckBox
+    Friend WithEvents lblTenpoNM34 As System.Windows.Forms.Label
+    Friend WithEvents lblTenpo34 As System.Windows.Forms.Label
+    Friend WithEvents Chk11 As System.Windows.Forms.CheckBox
+    Friend WithEvents lblTenpoNM11 As System.Windows.Forms.Label
+    Friend WithEvents lblTenpo11 As System.Windows.Forms.Label
+    Friend WithEvents Chk33 As System.Windows.Forms.CheckBox
+    Friend WithEvents lblTenpoNM33 As System.Windows.Forms.Label
+    Friend WithEvents lblTenpo33 As System.Windows.Forms.Label
+    Friend WithEvents Chk10 As System.Windows.Forms.CheckBox
+    Friend WithEvents lblTenpoNM10 As System.Windows.Forms.Label
+    Friend WithEvents lblTenpo10 As System.Windows.Forms.Label
+    Friend WithEvents Chk32 As System.Windows.Forms.CheckBox
+    Friend WithEvents lblTenpoNM32 As System.Windows.Forms.Label
+    Friend WithEvents lblTenpo32 As System.Windows.Forms.Label
+    Friend WithEvents Chk09 As System.Windows.Forms.CheckBox
+    Friend WithEvents lblTenpoNM09 As System.Windows.Forms.Label
+    Friend WithEvents lblTenpo09 As System.Windows.Forms.Label
+    Friend WithEvents Chk31 As System.Windows.Forms.CheckBox
+    Friend WithEvents lblTenpoNM31 As System.Windows.Forms.Label
+    Friend WithEvents lblTenpo31 As System.Windows.Forms.Label
+    Friend WithEvents Chk08 As System.Windows.Forms.CheckBox
+    Friend WithEvents lblTenpoNM08 As System.Windows.Forms.Label
+    Friend WithEvents lblTenpo08 As System.Windows.Forms.Label
+    Friend WithEvents Chk30 As System.Windows.Forms.CheckBox
+    Friend WithEvents lblTenpoNM30 As System.Windows.Forms.Label
+    Friend WithEvents lblTenpo30 As System.Windows.Forms.Label
+    Friend WithEvents Chk07 As System.Windows.Forms.CheckBox
+    Friend WithEvents lblTenpoNM07 As System.Windows.Forms.Label
+    Friend WithEvents lblTenpo07 As System.Windows.Forms.Label
+    Friend WithEvents Chk29 As System.Windows.Forms.CheckBox
+    Friend WithEvents lblTenpoNM29 As System.Windows.Forms.Label
+    Friend WithEvents lblTenpo29 As System.Windows.Forms.Label
+    Friend WithEvents Chk06 As System.Windows.Forms.CheckBox
+    Friend WithEvents lblTenpoNM06 As System.Windows.Forms.Label
+    Friend WithEvents lblTenpo06 As System.Windows.Forms.Label
+    Friend WithEvents Chk28 As System.Windows.Forms.CheckBox
+    Friend WithEvents lblTenpoNM28 As System.Windows.Forms.Label
+    Friend WithEvents lblTenpo28 As System.Windows.Forms.Label
+    Friend WithEvents Chk05 As System.Windows.Forms.CheckBox
+    Friend WithEvents lblTenpoNM05 As System.Windows.Forms.Label
+    Friend WithEvents lblTenpo05 As System.Windows.Forms.Label
+    Friend WithEvents Chk27 As System.Windows.Forms.CheckBox
+    Friend WithEvents lblTenpoNM27 As System.Windows.Forms.Label
+    Friend WithEvents lblTenpo27 As System.Windows.Forms.Label
+    Friend WithEvents Chk04 As System.Windows.Forms.CheckBox
+    Friend WithEvents lblTenpoNM04 As System.Windows.Forms.Label
+    Friend WithEvents lblTenpo04 As System.Windows.Forms.Label
+    Friend WithEvents Chk26 As System.Windows.Forms.CheckBox
+    Friend WithEvents lblTenpoNM26 As System.Windows.Forms.Label
+    Friend WithEvents lblTenpo26 As System.Windows.Forms.Label
+    Friend WithEvents Chk03 As System.Windows.Forms.CheckBox
+    Friend WithEvents lblTenpoNM03 As System.Windows.Forms.Label
+    Friend WithEvents lblTenpo03 As System.Windows.Forms.Label
+    Friend WithEvents Chk25 As System.Windows.Forms.CheckBox
+    Friend WithEvents lblTenpoNM25 As System.Windows.Forms.Label
+    Friend WithEvents lblTenpo25 As System.Windows.Forms.Label
+    Friend WithEvents Chk02 As System.Windows.Forms.CheckBox
+    Friend WithEvents lblTenpoNM02 As System.Windows.Forms.Label
+    Friend WithEvents lblTenpo02 As System.Windows.Forms.Label
+    Friend WithEvents Chk24 As System.Windows.Forms.CheckBox
+    Friend WithEvents lblTenpoNM24 As System.Windows.Forms.Label
+    Friend WithEvents lblTenpo24 As System.Windows.Forms.Label
+#End Region
+
+End Class
