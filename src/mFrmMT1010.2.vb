@@ -19,4 +19,107 @@ Partial Public Class mFrmMT1010
 #Region " Windows フォーム デザイナで生成されたコード "
 
 #End Region
+
+    '項目データ (gudt項目Data) の 1 件
+    Public Structure 項目
+        Public strNAME As String
+    End Structure
+
+    '---------------------------------------------------------------------
+    ' 店舗枠 intNo (1～75) : lblTenpoNN, lblTenpoNMNN, ChkNN (NN は 2 桁)
+    '---------------------------------------------------------------------
+    Private Function lblTenpo(ByVal intNo As Integer) As Label
+        Return CType(Panel1.Controls("lblTenpo" & Format(intNo, "00")), Label)
+    End Function
+
+    Private Function lblTenpoNM(ByVal intNo As Integer) As Label
+        Return CType(Panel1.Controls("lblTenpoNM" & Format(intNo, "00")), Label)
+    End Function
+
+    Private Function chk(ByVal intNo As Integer) As CheckBox
+        Return CType(Panel1.Controls("Chk" & Format(intNo, "00")), CheckBox)
+    End Function
+
+    Private Sub mFrmMT1010_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        'F実行 (12) まで添字に使う
+        ReDim Fkey(F実行)
+
+        mcnnMate = New OracleConnection(gstrIni接続)
+        mcnnMate.Open()
+        gcnnMate = mcnnMate
+
+        Sub画面初期化()
+    End Sub
+
+    Private Sub mFrmMT1010_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
+        mcnnMate.Close()
+    End Sub
+
+    '---------------------------------------------------------------------
+    ' 初期状態 : ヘッダーを消し、店舗枠を隠し、顧客番号を入力可にする
+    '---------------------------------------------------------------------
+    Private Sub Sub画面初期化()
+        Dim intNo As Integer
+        Dim ctl As Control
+
+        For Each ctl In New Control() {txt顧客番号, txt名前, txt郵便, txt住所, txt電話, txt携帯, txt店舗, lbl店舗名称, txt担当者, lbl担当者名称}
+            ctl.Text = ""
+        Next ctl
+
+        For intNo = 1 To 75
+            For Each ctl In New Control() {lblTenpo(intNo), lblTenpoNM(intNo), chk(intNo)}
+                ctl.Visible = False
+                ctl.Enabled = True
+            Next ctl
+        Next intNo
+
+        Me.Fkey(F終了) = True
+        Me.Fkey(F中止) = True
+        Me.Fkey(F検索) = True
+        Me.Fkey(F実行) = False
+        subFkey_Function()
+
+        txt顧客番号.ReadOnly = False
+        Me.ActiveControl = txt顧客番号
+    End Sub
+
+    '---------------------------------------------------------------------
+    ' ファンクションキーパネルに見出しと使用可否 (Fkey) を表示する
+    '---------------------------------------------------------------------
+    Private Sub subFkey_Function()
+        Dim intKey As Integer
+
+        CntFP.Fkey(F終了).Text = "F1" & vbCrLf & "終了"
+        CntFP.Fkey(F中止).Text = "F3" & vbCrLf & "中止"
+        CntFP.Fkey(F検索).Text = "F11" & vbCrLf & "検索"
+        CntFP.Fkey(F実行).Text = "F12" & vbCrLf & "実行"
+        For intKey = 1 To 12
+            CntFP.Fkey(intKey).Enabled = Me.Fkey(intKey)
+        Next intKey
+    End Sub
+
+    Private Sub mFrmMT1010_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles Me.KeyDown
+        If e.KeyCode >= Keys.F1 AndAlso e.KeyCode <= Keys.F12 Then
+            e.Handled = True
+            SubFkey_Job(e.KeyCode - Keys.F1 + 1)
+        End If
+    End Sub
+
+    Private Sub CntFP_FkeyClick(ByVal intKey As Integer) Handles CntFP.FkeyClick
+        SubFkey_Job(intKey)
+    End Sub
+
+    '---------------------------------------------------------------------
+    ' キー intKey (1～12) の処理。Fkey(intKey) が True の時だけ
+    '---------------------------------------------------------------------
+    Private Sub SubFkey_Job(ByVal intKey As Integer)
+        If Not Me.Fkey(intKey) Then
+            Exit Sub
+        End If
+
+        Select Case intKey
+            Case F終了
+                Me.Close()
+        End Select
+    End Sub
 End Class

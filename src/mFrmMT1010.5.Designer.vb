@@ -4,23 +4,23 @@ Partial Class mFrmMT1010
     Friend WithEvents lblTITLE As System.Windows.Forms.Label
     Friend WithEvents CntFP As cntFkeyPanel86.cntFkeyPanel86
     Friend WithEvents lbl名前 As System.Windows.Forms.Label
-    Friend WithEvents txt名前 As WelvolorTextBox.WelvolorTextBox
+    Friend WithEvents txt名前 As NnsTextBox.NnsTextBox
     Friend WithEvents pnlHead As System.Windows.Forms.Panel
-    Friend WithEvents txt郵便 As WelvolorTextBox.WelvolorTextBox
+    Friend WithEvents txt郵便 As NnsTextBox.NnsTextBox
     Friend WithEvents lbl郵便 As System.Windows.Forms.Label
-    Friend WithEvents txt住所 As WelvolorTextBox.WelvolorTextBox
+    Friend WithEvents txt住所 As NnsTextBox.NnsTextBox
     Friend WithEvents lbl住所 As System.Windows.Forms.Label
-    Friend WithEvents txt電話 As WelvolorTextBox.WelvolorTextBox
+    Friend WithEvents txt電話 As NnsTextBox.NnsTextBox
     Friend WithEvents lbl電話 As System.Windows.Forms.Label
-    Friend WithEvents txt携帯 As WelvolorTextBox.WelvolorTextBox
+    Friend WithEvents txt携帯 As NnsTextBox.NnsTextBox
     Friend WithEvents lbl携帯 As System.Windows.Forms.Label
-    Friend WithEvents txt顧客番号 As WelvolorTextBox.WelvolorTextBox
+    Friend WithEvents txt顧客番号 As NnsTextBox.NnsTextBox
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents lbl店舗名称 As System.Windows.Forms.Label
-    Friend WithEvents txt店舗 As WelvolorTextBox.WelvolorTextBox
+    Friend WithEvents txt店舗 As NnsTextBox.NnsTextBox
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents lbl担当者名称 As System.Windows.Forms.Label
-    Friend WithEvents txt担当者 As WelvolorTextBox.WelvolorTextBox
+    Friend WithEvents txt担当者 As NnsTextBox.NnsTextBox
     Friend WithEvents Label4 As System.Windows.Forms.Label
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
     Friend WithEvents Chk45 As System.Windows.Forms.CheckBox
