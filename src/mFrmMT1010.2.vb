@@ -120,6 +120,54 @@ Partial Public Class mFrmMT1010
         Select Case intKey
             Case F終了
                 Me.Close()
+            Case F中止
+                Sub画面初期化()
+            Case F検索
+                SubF検索()
         End Select
     End Sub
+    '---------------------------------------------------------------------
+    ' F11 検索 : 顧客番号の顧客をヘッダーに出し、店舗ごとの DM を一覧にする
+    '---------------------------------------------------------------------
+    Private Sub SubF検索()
+        If txt顧客番号.Text = "" Then
+            MsgBox("顧客番号を入力してください。", MsgBoxStyle.Exclamation, lblTITLE.Text)
+            Exit Sub
+        End If
+
+        mstrSQL_Main = "SELECT KMF.NAME, KMF.YUBIN, KMF.JUSYO, KMF.TEL, KMF.KEITAI, KMF.TENPO, TENPO.TENPONM, KMF.TANTO, TANTO.TANTONM" _
+            & " FROM KMF LEFT JOIN TENPO ON TENPO.KAISYA = KMF.KAISYA AND TENPO.TENPOCD = KMF.TENPO" _
+            & " LEFT JOIN TANTO ON TANTO.KAISYA = KMF.KAISYA AND TANTO.TANTOCD = KMF.TANTO"
+        mstrSQL_Where = " WHERE KMF.KAISYA = :KAISYA AND KMF.CD = :CD"
+        mstrSQL_Order = " ORDER BY KMF.CD"
+        mstrSQL = mstrSQL_Main & mstrSQL_Where & mstrSQL_Order
+
+        mcmdMate = New OracleCommand(mstrSQL, mcnnMate)
+        mcmdMate.Parameters.AddWithValue("KAISYA", gintIni会社)
+        mcmdMate.Parameters.AddWithValue("CD", CLng(txt顧客番号.Text))
+        mdrdMate = mcmdMate.ExecuteReader()
+        mdtbKMF = New DataTable
+        mdtbKMF.Load(mdrdMate)
+
+        If mdtbKMF.Rows.Count = 0 Then
+            MsgBox("該当する顧客がありません。", MsgBoxStyle.Exclamation, lblTITLE.Text)
+            Exit Sub
+        End If
+
+        With mdtbKMF.Rows(0)
+            txt名前.Text = .Item("NAME") & ""
+            txt郵便.Text = .Item("YUBIN") & ""
+            txt住所.Text = .Item("JUSYO") & ""
+            txt電話.Text = .Item("TEL") & ""
+            txt携帯.Text = .Item("KEITAI") & ""
+            txt店舗.Text = .Item("TENPO") & ""
+            lbl店舗名称.Text = .Item("TENPONM") & ""
+            txt担当者.Text = .Item("TANTO") & ""
+            lbl担当者名称.Text = .Item("TANTONM") & ""
+        End With
+        txt顧客番号.ReadOnly = True
+
+        SuB顧客店舗DM_取得()
+    End Sub
+
 End Class

@@ -35,6 +35,28 @@ Friend Module TestScreen
         GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm, {New KeyEventArgs(key)})
     End Sub
 
+    'subAction の間に出たモーダルのメッセージを閉じ (押されるのを待たずに)、その数を返す
+    Friend Function FncCloseMessages(ByVal subAction As Action) As Integer
+        Dim intCount As Integer
+        Dim tmr As New Timer With {.Interval = 100}
+
+        AddHandler tmr.Tick, Sub()
+                                 For Each frmOpen As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                     If frmOpen.Modal Then
+                                         intCount += 1
+                                         frmOpen.Close()
+                                     End If
+                                 Next frmOpen
+                             End Sub
+        tmr.Start()
+        Try
+            subAction()
+        Finally
+            tmr.Dispose()
+        End Try
+        Return intCount
+    End Function
+
     '表示中の店舗枠の「店舗コード 店舗名 チェック」
     Friend Function FncSlots(ByVal frm As mFrmMT1010) As List(Of String)
         Dim lst As New List(Of String)
