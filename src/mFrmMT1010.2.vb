@@ -124,6 +124,8 @@ Partial Public Class mFrmMT1010
                 Sub画面初期化()
             Case F検索
                 SubF検索()
+            Case F実行
+                SubF実行()
         End Select
     End Sub
     '---------------------------------------------------------------------
@@ -168,6 +170,47 @@ Partial Public Class mFrmMT1010
         txt顧客番号.ReadOnly = True
 
         SuB顧客店舗DM_取得()
+    End Sub
+
+    '---------------------------------------------------------------------
+    ' F12 実行 : 表示中の店舗の DM チェックを KMFTENPO へ書く (1 つのトランザクションで)
+    '  UPDATE = 1 の店舗は書き換え、他はチェックがあれば加える。使えない店舗枠は触らない
+    '---------------------------------------------------------------------
+    Private Sub SubF実行()
+        Dim Row As DataRow
+        Dim intSPLIT As Integer
+
+        Try
+            mtrnOracle = mcnnMate.BeginTransaction()
+            For intSPLIT = 0 To Math.Min(gdtbMain.Rows.Count, 75) - 1
+                Row = gdtbMain.Rows(intSPLIT)
+                If chk(intSPLIT + 1).Enabled Then
+                    With gobjKMFTENPO
+                        .gintKAISYA = gintIni会社
+                        .gintTENPO = CInt(Row.Item("TENPOCD"))
+                        .glngCD = CLng(txt顧客番号.Text)
+                        .gudtKMFTENPO.intDMFLG = If(chk(intSPLIT + 1).Checked, 1, 0)
+                        If CInt(Row.Item("UPDATE")) = 1 Then
+                            .FncKMFTENPO_Update(mtrnOracle)
+                        ElseIf chk(intSPLIT + 1).Checked Then
+                            .FncKMFTENPO_Insert(mtrnOracle)
+                        End If
+                    End With
+                End If
+            Next intSPLIT
+            mtrnOracle.Commit()
+        Catch ex As Exception
+            If Not mtrnOracle Is Nothing Then
+                mtrnOracle.Rollback()
+            End If
+            MsgBox("更新できませんでした。" & vbCrLf & ex.Message, MsgBoxStyle.Critical, lblTITLE.Text)
+            Exit Sub
+        Finally
+            mtrnOracle = Nothing
+        End Try
+
+        MsgBox("更新しました。", MsgBoxStyle.Information, lblTITLE.Text)
+        Sub画面初期化()
     End Sub
 
 End Class

@@ -30,6 +30,14 @@ Friend Module TestScreen
         End Using
     End Function
 
+    '顧客 lngCD の KMFTENPO ("店舗:DMFLG" を店舗順に)
+    Friend Function FncRecords(ByVal lngCD As Long) As String
+        Dim dtb As New DataTable
+        dtb.Load(New OracleCommand("SELECT TENPO || ':' || DMFLG AS R FROM KMFTENPO WHERE CD = " & lngCD & " ORDER BY TENPO",
+                                   clsCommDB.CommDB.gcnnMate).ExecuteReader())
+        Return String.Join(" ", dtb.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("R"))))
+    End Function
+
     'キーを押す (KeyPreview でフォームに届く KeyDown)
     Friend Sub SubPress(ByVal frm As Form, ByVal key As Keys)
         GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm, {New KeyEventArgs(key)})
