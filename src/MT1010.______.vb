@@ -62,7 +62,7 @@ Partial Public Class mFrmMT1010
 
             'ラベルに表示
             lblTenpo(intSPLIT + 1).Text = Format(CInt(Row.Item("TENPOCD")), "0")
-            lblTenpoNM(intSPLIT + 1).Text = CStr(Row.Item("TENPONM"))
+            lblTenpoNM(intSPLIT + 1).Text = Row.Item("TENPONM") & ""
             chk(intSPLIT + 1).Checked = CBool(Row.Item("DM"))
 
             '担当者・部署に制限がある場合

@@ -39,12 +39,13 @@ Public Class StoreDMTests
 
     <Fact>
     Public Sub Lookup_lists_the_company_stores_with_the_customer_DM_checks()
-        Dim frm As mFrmMT1010 = FncOpen(STORES)
+        '104 は店舗名なし (Oracle では空文字も NULL)
+        Dim frm As mFrmMT1010 = FncOpen(STORES & "INSERT INTO TENPO VALUES (1, 104, NULL);")
 
         frm.txt顧客番号.Text = "1001"
         frm.SuB顧客店舗DM_取得()
 
-        Assert.Equal({"101 本店 True", "102 駅前店 False", "103 北店 False"}, FncSlots(frm))
+        Assert.Equal({"101 本店 True", "102 駅前店 False", "103 北店 False", "104  False"}, FncSlots(frm))
         Assert.Equal("F1 F3 F12", FncEnabledKeys(frm))
         frm.Close()
     End Sub
