@@ -132,7 +132,8 @@ Partial Public Class mFrmMT1010
     ' F11 検索 : 顧客番号の顧客をヘッダーに出し、店舗ごとの DM を一覧にする
     '---------------------------------------------------------------------
     Private Sub SubF検索()
-        If txt顧客番号.Text = "" Then
+        '貼り付けた文字は NnsTextBox の数字だけの制限を通らない
+        If txt顧客番号.Text = "" OrElse txt顧客番号.Text Like "*[!0-9]*" Then
             MsgBox("顧客番号を入力してください。", MsgBoxStyle.Exclamation, lblTITLE.Text)
             Exit Sub
         End If

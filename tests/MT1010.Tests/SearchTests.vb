@@ -46,10 +46,12 @@ Public Class SearchTests
     <Theory>
     <InlineData("")>
     <InlineData("2001")>
+    <InlineData("A1001")>
     Public Sub A_blank_or_unknown_number_shows_a_message_and_loads_nothing(ByVal strCD As String)
         Dim frm As mFrmMT1010 = FncOpen(DATA)
 
-        frm.txt顧客番号.Text = strCD
+        '貼り付けは数字だけの制限を通らない
+        frm.txt顧客番号.Paste(strCD)
         Assert.Equal(1, FncCloseMessages(Sub() SubPress(frm, Keys.F11)))
 
         Assert.Equal("", frm.txt名前.Text)
