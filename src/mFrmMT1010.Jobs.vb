@@ -16,10 +16,6 @@ Imports Frm顧客検索.顧客検索
 Partial Public Class mFrmMT1010
     Inherits System.Windows.Forms.Form
 
-#Region " Windows フォーム デザイナで生成されたコード "
-
-#End Region
-
     '項目データ (gudt項目Data) の 1 件
     Public Structure 項目
         Public strNAME As String

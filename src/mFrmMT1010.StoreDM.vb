@@ -4,8 +4,6 @@ Option Explicit On
 
 Partial Public Class mFrmMT1010
     Inherits System.Windows.Forms.Form
-#Region " Windows フォーム デザイナでブロック化が必要です "
-#End Region
 
     Public Sub SuB顧客店舗DM_取得()
 
