@@ -11,8 +11,6 @@ Partial Public Class mFrmMT1010
         Dim intMAX As Integer
         Dim intSPLIT As Integer
 
-        intMAX = gdtbMain.Rows.Count - 1
-
         ' Emptied before refilling so a repeated lookup replaces the previous store list instead
         ' of appending to it.
         gdtbMain.Clear()
