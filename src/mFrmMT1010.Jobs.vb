@@ -166,7 +166,7 @@ Partial Public Class mFrmMT1010
         End With
         txt顧客番号.ReadOnly = True
 
-        SuB顧客店舗DM_取得()
+        Sub顧客店舗DM_取得()
     End Sub
 
     '---------------------------------------------------------------------

@@ -5,7 +5,7 @@ Option Explicit On
 Partial Public Class mFrmMT1010
     Inherits System.Windows.Forms.Form
 
-    Public Sub SuB顧客店舗DM_取得()
+    Public Sub Sub顧客店舗DM_取得()
 
         Dim Row As DataRow
         Dim intMAX As Integer

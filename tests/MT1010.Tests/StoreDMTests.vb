@@ -43,7 +43,7 @@ Public Class StoreDMTests
         Dim frm As mFrmMT1010 = FncOpen(STORES & "INSERT INTO TENPO VALUES (1, 104, NULL);")
 
         frm.txt顧客番号.Text = "1001"
-        frm.SuB顧客店舗DM_取得()
+        frm.Sub顧客店舗DM_取得()
 
         Assert.Equal({"101 本店 True", "102 駅前店 False", "103 北店 False", "104  False"}, FncSlots(frm))
         Assert.Equal("F1 F3 F12", FncEnabledKeys(frm))
@@ -60,7 +60,7 @@ Public Class StoreDMTests
         Dim frm As mFrmMT1010 = FncOpen(strSQL)
 
         frm.txt顧客番号.Text = "1"
-        frm.SuB顧客店舗DM_取得()
+        frm.Sub顧客店舗DM_取得()
 
         Dim lst As List(Of String) = FncSlots(frm)
         Assert.Equal(75, lst.Count)
@@ -73,7 +73,7 @@ Public Class StoreDMTests
         Dim frm As mFrmMT1010 = FncOpen(STORES, 102)
 
         frm.txt顧客番号.Text = "1001"
-        frm.SuB顧客店舗DM_取得()
+        frm.Sub顧客店舗DM_取得()
 
         Assert.False(frm.Chk01.Enabled)
         Assert.True(frm.Chk02.Enabled)
@@ -87,9 +87,9 @@ Public Class StoreDMTests
         Dim frm As mFrmMT1010 = FncOpen(STORES)
 
         frm.txt顧客番号.Text = "1001"
-        frm.SuB顧客店舗DM_取得()
+        frm.Sub顧客店舗DM_取得()
         frm.txt顧客番号.Text = "1002"
-        frm.SuB顧客店舗DM_取得()
+        frm.Sub顧客店舗DM_取得()
 
         Assert.Equal({"101 本店 False", "102 駅前店 False", "103 北店 True"}, FncSlots(frm))
         Assert.Equal(3, gdtbMain.Rows.Count)
